@@ -23,7 +23,7 @@ Public NotInheritable Class AboutBox
         ' The button shows the language it would switch to, so "EN" means Russian is active and
         ' the Russian text is shown. Any other caption matches neither branch and leaves the
         ' designer title "AboutBox" and an empty body.
-        If My.Forms.Form1.Button7.Text = "EN" Then
+        If My.Forms.Form1.ButtonLanguage.Text = "EN" Then
             Me.Text = String.Format("О программе {0}", applicationTitle)
             Me.txtAbout.Text = ("Данная програма позволяет менять прошивки, модель устройства, на некоторых моделях может поднять максимальную скорость, проверяет целостность бутлоадера и прошивки." & vbCrLf &
                 "Поддерживаются такие модели:" & vbCrLf &
@@ -34,7 +34,7 @@ Public NotInheritable Class AboutBox
                 "PTR Elite, данная модель поддерживается частично. В ней 4 процессора, и пока сделанна поддержка только основного процессора, в котором хранятся данные и прошивка. Есть 2 версии бутлоадеров. В дальнейшем я сделаю возможность смены прошивок всех устройств." & vbCrLf &
                 "Так же в дальнейших планах будет редактор и просмотр состояния BMS и BLE некоторых моделей." & vbCrLf &
                 "Если кто финансово поддержит проект - буду рад, PayPal donate@mail.example , Payoneer 12345678")
-        ElseIf My.Forms.Form1.Button7.Text = "RU" Then
+        ElseIf My.Forms.Form1.ButtonLanguage.Text = "RU" Then
             ' The English lines are joined with vbLf while the Russian ones use vbCrLf; the rich
             ' text box breaks lines on either.
             Me.Text = String.Format("About {0}", applicationTitle)

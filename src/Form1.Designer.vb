@@ -22,18 +22,18 @@ Partial Class Form1
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.Button7 = New System.Windows.Forms.Button()
+        Me.ButtonLanguage = New System.Windows.Forms.Button()
         Me.ButtonAbout = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
-        'Button7
+        'ButtonLanguage
         '
-        Me.Button7.Location = New System.Drawing.Point(12, 12)
-        Me.Button7.Name = "Button7"
-        Me.Button7.Size = New System.Drawing.Size(75, 23)
-        Me.Button7.TabIndex = 0
-        Me.Button7.Text = "EN"
-        Me.Button7.UseVisualStyleBackColor = True
+        Me.ButtonLanguage.Location = New System.Drawing.Point(12, 12)
+        Me.ButtonLanguage.Name = "ButtonLanguage"
+        Me.ButtonLanguage.Size = New System.Drawing.Size(75, 23)
+        Me.ButtonLanguage.TabIndex = 0
+        Me.ButtonLanguage.Text = "EN"
+        Me.ButtonLanguage.UseVisualStyleBackColor = True
         '
         'ButtonAbout
         '
@@ -50,13 +50,13 @@ Partial Class Form1
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(424, 361)
         Me.Controls.Add(Me.ButtonAbout)
-        Me.Controls.Add(Me.Button7)
+        Me.Controls.Add(Me.ButtonLanguage)
         Me.Name = "Form1"
         Me.Text = "Ninebot"
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents ButtonLanguage As System.Windows.Forms.Button
     Friend WithEvents ButtonAbout As System.Windows.Forms.Button
 
 End Class

@@ -6,11 +6,11 @@ Public Class Form1
     ''' <summary>
     ''' The caption names the language the button would switch to, so it swaps between "EN" and "RU".
     ''' </summary>
-    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
-        If Button7.Text = "EN" Then
-            Button7.Text = "RU"
+    Private Sub ButtonLanguage_Click(sender As Object, e As EventArgs) Handles ButtonLanguage.Click
+        If ButtonLanguage.Text = "EN" Then
+            ButtonLanguage.Text = "RU"
         Else
-            Button7.Text = "EN"
+            ButtonLanguage.Text = "EN"
         End If
     End Sub
 

@@ -10,7 +10,7 @@ Public Class AboutBoxTests
         Global.Ninebot.My.Forms.AboutBox = Nothing
         Dim main = Global.Ninebot.My.Forms.Form1
         main.Show()
-        main.Button7.Text = caption
+        main.ButtonLanguage.Text = caption
         Dim about = Global.Ninebot.My.Forms.AboutBox
         Dim seen As String() = Nothing
         Dim onShown As EventHandler = Sub(sender, e)
